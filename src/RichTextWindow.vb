@@ -1,18 +1,3 @@
-Partial Public Class SendingCommands
-    Inherits System.Windows.Forms.Form
-
-    Public Sub New()
-        MyBase.New()
-
-        'This call is required by the Windows Form Designer.
-        InitializeComponent()
-
-        'Add any initialization after the InitializeComponent() call
-
-    End Sub
-
-End Class
-
 Partial Public Class RichTextWindow
     Inherits System.Windows.Forms.Form
 
